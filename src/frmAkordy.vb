@@ -92,7 +92,7 @@ Public Class frmAkordy
                     Next
                     iRadka = iRadka + 1
                 Catch ex As MalformedLineException
-                    MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                    MsgBox("Line " & ex.LineNumber & " is not valid and will be skipped.")
                 End Try
             End While
             Text = "Akordy (" & iRadka & ")"
