@@ -75,13 +75,14 @@ Public Class frmAkordy
     Private Sub CtiSoubor()
         Using parser As New TextFieldParser(Application.StartupPath & "\akordy.txt")
             Dim parts As String()
-            Dim idx, iRadka As Integer
+            Dim idx, iRadka, iRadkaSouboru As Integer
 
             parser.TextFieldType = FieldType.Delimited
             parser.SetDelimiters({","})
             iRadka = 0
             While parser.EndOfData = False
                 Try
+                    iRadkaSouboru = parser.LineNumber
                     parts = parser.ReadFields()
                     idx = 0
                     For Each str As String In parts
@@ -93,6 +94,10 @@ Public Class frmAkordy
                     iRadka = iRadka + 1
                 Catch ex As MalformedLineException
                     MsgBox("Line " & ex.LineNumber & " is not valid and will be skipped.")
+                Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is IndexOutOfRangeException
+                    ' A value is not a number, or there are more than the row holds: take the name out again.
+                    cboAkordy.Items.RemoveAt(iRadka)
+                    MsgBox("Line " & iRadkaSouboru & " is not valid and will be skipped.")
                 End Try
             End While
             Text = "Akordy (" & iRadka & ")"

@@ -65,7 +65,7 @@ Public Class FrmAkordyTests
                                     Next
                                 End Sub
         closer.Start()
-        Using form = Open("C,99,3,2,0,1,0", """Bad""x,0,0", "Em,0,2,2,0,0,0")
+        Using form = Open("C,99,3,2,0,1,0", """Bad""x,0,0", "D,99,99,0,2,3,2,", "G,3,2,0,0,0,3,3,3", "Em,0,2,2,0,0,0")
             closer.Dispose()
             Assert.Equal("Akordy (2)", form.Text)
             Dim combo = Find(Of ComboBox)(form, "cboAkordy")
