@@ -5,7 +5,7 @@ Public Class frmAkordy
     Private Akordy(1000, 6) As Integer
     Private Prst(6) As PictureBox
     Private Nic(6) As PictureBox
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmAkordy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Prst(0) = picPrst0
         Prst(1) = picPrst1
         Prst(2) = picPrst2
